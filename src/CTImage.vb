@@ -1,0 +1,50 @@
+Imports Guna.UI2.WinForms
+
+Public Class CTImage
+
+    Public Sub New()
+        InitializeComponent()
+
+    End Sub
+    Protected Overrides ReadOnly Property CreateParams() As CreateParams
+        Get
+            Dim cp = MyBase.CreateParams
+            ' Adding the Win32 CS_DROPSHADOW class style (&H20000) gives this borderless window a
+            ' drop shadow.
+            cp.ClassStyle = cp.ClassStyle Or &H20000
+            Return cp
+        End Get
+    End Property
+    Private Sub CTImage_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    End Sub
+
+    Private Sub Btn_Change_Click(sender As Object, e As EventArgs) Handles Btn_Change.Click
+        Dim ImageAccForm As New OpenFileDialog
+        ImageAccForm.ShowDialog()
+        Dim ImagePath As String = Microsoft.VisualBasic.Right(ImageAccForm.FileName, 3)
+        ' Only the last three characters are compared, after lowercasing, so "PHOTO.PNG" passes
+        ' but a ".jpeg" file is rejected.
+        Dim ImageFormat As String = Microsoft.VisualBasic.Right(LCase(ImageAccForm.FileName), 3)
+        If ImageFormat = "jpg" OrElse ImageFormat = "png" OrElse ImageFormat = "bmp" Then
+            My.Settings.ImagePath = ImageAccForm.FileName
+            ValreRixSys.Guna2CirclePictureBox1.Image = Image.FromFile(ImageAccForm.FileName)
+            Close()
+        Else
+            ValreRixSys.SetShowMsg(False, "圖片僅支援 jpg、png、bmp、gif")
+        End If
+        ' The overlay is hidden whether or not the file was accepted, while this dialog stays open
+        ' after a rejected file.
+        CTOpacityScreen.Hide()
+    End Sub
+
+    Private Sub Btn_Preset_Click(sender As Object, e As EventArgs) Handles Btn_Preset.Click
+        My.Settings.ImagePath = ""
+        ValreRixSys.Guna2CirclePictureBox1.Image = My.Resources.AccImg
+        Close()
+        CTOpacityScreen.Hide()
+    End Sub
+    Private Sub Btn_Close_Click(sender As Object, e As EventArgs) Handles Btn_Close.Click
+        CTOpacityScreen.Hide()
+    End Sub
+
+End Class
