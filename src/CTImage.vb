@@ -22,10 +22,10 @@ Public Class CTImage
         Dim ImageAccForm As New OpenFileDialog
         ImageAccForm.ShowDialog()
         Dim ImagePath As String = Microsoft.VisualBasic.Right(ImageAccForm.FileName, 3)
-        ' Only the last three characters are compared, after lowercasing, so "PHOTO.PNG" passes
-        ' but a ".jpeg" file is rejected.
+        ' Only the last three characters are compared with jpg, png, bmp and gif, after lowercasing,
+        ' so "PHOTO.PNG" passes but a ".jpeg" file is rejected.
         Dim ImageFormat As String = Microsoft.VisualBasic.Right(LCase(ImageAccForm.FileName), 3)
-        If ImageFormat = "jpg" OrElse ImageFormat = "png" OrElse ImageFormat = "bmp" Then
+        If ImageFormat = "jpg" OrElse ImageFormat = "png" OrElse ImageFormat = "bmp" OrElse ImageFormat = "gif" Then
             My.Settings.ImagePath = ImageAccForm.FileName
             ValreRixSys.Guna2CirclePictureBox1.Image = Image.FromFile(ImageAccForm.FileName)
             Close()
