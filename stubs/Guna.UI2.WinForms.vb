@@ -112,9 +112,15 @@ Namespace Guna.UI2.WinForms
         Public Property BorderRadius As Integer
         Public Property PlaceholderForeColor As Color
         Public Property PlaceholderText As String
-        Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-        End Sub
+        ''' <summary>A transparent BackColor, the colour behind the rounded box, is not drawn.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If value.A = 255 Then MyBase.BackColor = value
+            End Set
+        End Property
         Public Property DefaultText As String
             Get
                 Return Text
@@ -144,9 +150,15 @@ Namespace Guna.UI2.WinForms
         Public Property BorderColor As Color
         Public Property BorderRadius As Integer
         Public Property FocusedColor As Color
-        Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-        End Sub
+        ''' <summary>A transparent BackColor, the colour behind the rounded box, is not drawn.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If value.A = 255 Then MyBase.BackColor = value
+            End Set
+        End Property
         Public Property FillColor As Color
             Get
                 Return BackColor
