@@ -51,6 +51,8 @@ Partial Class CTSetup
         'CTSetup
         '
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(38, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(67, Byte), Integer))
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(576, 640)
         Me.Controls.Add(Me.UserControlRisk1)
         Me.Controls.Add(Me.UserControlRing1)
