@@ -27,15 +27,12 @@ Namespace My
         End Property
 
         'Where UpdatetOnline reads version.txt and the program file: a URL, or a folder relative to the program's.
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("UpdateServer/")>
-        Public Property UpdateUrl() As String
+        Public ReadOnly Property UpdateUrl() As String
             Get
                 Return CType(Me("UpdateUrl"), String)
             End Get
-            Set(value As String)
-                Me("UpdateUrl") = value
-            End Set
         End Property
     End Class
 
