@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Net
-
 Public Class ValreRixSys
     Private ReadOnly Broker As New FuturesBroker
     Private ReadOnly Strategy As New StrategySignal
@@ -14,7 +11,7 @@ Public Class ValreRixSys
 #Region "UI"
     Private Sub ValreRixSys_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The account image chosen in CTImage lasts across starts while its file is there.
-        If My.Settings.ImagePath <> "" AndAlso File.Exists(My.Settings.ImagePath) Then
+        If My.Settings.ImagePath <> "" AndAlso My.Computer.FileSystem.FileExists(My.Settings.ImagePath) Then
             Guna2CirclePictureBox1.Image = Image.FromFile(My.Settings.ImagePath)
         Else
             Guna2CirclePictureBox1.Image = My.Resources.AccImg
@@ -163,11 +160,11 @@ Public Class ValreRixSys
     Public Sub UpdatetOnline()
         Try
             Dim Server As New Uri(New Uri(AppDomain.CurrentDomain.BaseDirectory), My.Settings.UpdateUrl)
-            Using Client As New WebClient
+            Using Client As New System.Net.WebClient
                 Dim Newest As New Version(Client.DownloadString(New Uri(Server, "version.txt")).Trim())
                 Dim Running As Version = GetType(ValreRixSys).Assembly.GetName().Version
                 If Newest > Running Then
-                    Dim NewProgram As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ValreRix_" & Newest.ToString() & ".exe")
+                    Dim NewProgram As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ValreRix_" & Newest.ToString() & ".exe")
                     Client.DownloadFile(New Uri(Server, "ValreRix.exe"), NewProgram)
                     Process.Start(NewProgram)
                     CloseForm()

@@ -1,8 +1,6 @@
 ' Stand-in for the Guna.UI2.WinForms control library, which NuGet does not serve here. Each control derives from
 ' the nearest WinForms control and keeps only the members that the program's designers and code set or call.
 ' The look (rounded corners, gradients, shadows, animations) is not drawn: those values are only held.
-Imports System.ComponentModel
-Imports System.Text.RegularExpressions
 
 Namespace Guna.UI2.WinForms.Enums
     Public Enum ControlBoxStyle

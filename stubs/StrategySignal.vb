@@ -2,8 +2,6 @@
 ' Strategy.txt beside the program, read anew at each call so that it may be edited while the program runs: one
 ' line a symbol, "SYMBOL,LOTS" (for example "TXF,2"; a negative number is a short position). A symbol that the
 ' file lacks, or a missing file, has no position.
-Imports System.IO
-
 Public Class StrategySignal
     Public Function GetLots(Symbol As String) As Integer
         Dim FilePath As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Strategy.txt")

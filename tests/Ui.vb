@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>Reaches the program's forms as its own code does, through My.Forms, and acts on them as a user would.</summary>
