@@ -19,7 +19,6 @@ Public Class MainWindowTests
         End Using
         Global.ValreRix.My.Settings.ImagePath = Picture
         Assert.Equal(New Size(3, 5), NewMain().Guna2CirclePictureBox1.Image.Size)
-        NewMain().Dispose()
         File.Delete(Picture)
         Assert.Equal(New Size(64, 64), NewMain().Guna2CirclePictureBox1.Image.Size)
     End Sub

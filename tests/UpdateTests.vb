@@ -28,11 +28,23 @@ Public Class UpdateTests
         Assert.Equal(File.ReadAllBytes(Served), File.ReadAllBytes(Downloaded))
         Assert.True(Main.IsDisposed)
         ' The new program runs under mono here; it is found by its command line and ended.
-        Dim Started = Directory.GetDirectories("/proc").Where(Function(d) Char.IsDigit(Path.GetFileName(d)(0))).
-            Where(Function(d) File.Exists(d & "/cmdline") AndAlso File.ReadAllText(d & "/cmdline").Contains(Downloaded)).ToList()
+        Dim Started As New List(Of Process)
+        For Wait As Integer = 1 To 50
+            Started = Process.GetProcesses().Where(Function(p) CommandLine(p.Id).Contains(Downloaded)).ToList()
+            If Started.Any() Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
         Assert.NotEmpty(Started)
-        Started.ForEach(Sub(d) Process.GetProcessById(CInt(Path.GetFileName(d))).Kill())
+        Started.ForEach(Sub(p) p.Kill())
     End Sub
+
+    Private Shared Function CommandLine(Id As Integer) As String
+        Try
+            Return File.ReadAllText("/proc/" & Id & "/cmdline")
+        Catch ex As IOException
+            Return ""
+        End Try
+    End Function
 
     <Fact>
     Public Sub SameVersionIsReportedAsTheNewest()
