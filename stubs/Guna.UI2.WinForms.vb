@@ -74,13 +74,20 @@ Namespace Guna.UI2.WinForms
         Public Property FillColor2 As Color
     End Class
 
-    ''' <summary>A button that closes the form it sits on once its Click handlers have run.</summary>
+    ''' <summary>
+    ''' A button that closes the form it sits on once its Click handlers have run. As a window's close box, it stays
+    ''' above the controls beside it, which a larger font may scale over it.
+    ''' </summary>
     Public Class Guna2ControlBox
         Inherits Guna2Button
         Public Property ControlBoxStyle As Enums.ControlBoxStyle
         Public Property IconColor As Color
         Public Sub New()
             Text = "X"
+        End Sub
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then BringToFront()
         End Sub
         Protected Overrides Sub OnClick(e As EventArgs)
             Dim Owner As Form = FindForm()

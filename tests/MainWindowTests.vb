@@ -60,20 +60,29 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub HelpButtonOpensHelpOnItsOwnPage()
-        Dim Shown As String = Nothing
-        Using Watch As New Timer With {.Interval = 50}
-            AddHandler Watch.Tick, Sub()
-                                       If Not Forms.CTHelp.Visible Then Return
-                                       Watch.Stop()
-                                       Shown = Forms.CTHelp.TabControlExt1.SelectedTab.Name
-                                       Raise(Forms.CTHelp.Btn_Close, "OnClick")
-                                   End Sub
-            Watch.Start()
-            Raise(Forms.CTSetup.UserControlRisk1.HelpBtn_LimitOrder, "OnClick")
-        End Using
-        Assert.Equal("單日上限", Shown)
-        Assert.False(Forms.CTHelp.Visible)
+    Public Sub HelpButtonOpensHelpOnItsOwnPageWithItsCloseBoxOnTop()
+        Dim Risk As UserControlRisk = Forms.CTSetup.UserControlRisk1
+        For Each Help In {(Button:=Risk.HelpBtn_ErrorOrder, Page:="異常下單"), (Button:=Risk.HelpBtn_LimitOrder, Page:="單日上限")}
+            Dim Shown As String = Nothing, VisiblePages As String = Nothing, AtCloseBox As Control = Nothing
+            Using Watch As New Timer With {.Interval = 50}
+                AddHandler Watch.Tick, Sub()
+                                           If Not Forms.CTHelp.Visible Then Return
+                                           Watch.Stop()
+                                           With Forms.CTHelp
+                                               Shown = .TabControlExt1.SelectedTab.Name
+                                               VisiblePages = String.Join(",", .TabControlExt1.TabPages.Cast(Of TabPage).Where(Function(p) p.Visible).Select(Function(p) p.Name))
+                                               Dim Box As Rectangle = .Btn_Close.Bounds
+                                               AtCloseBox = .Btn_Close.Parent.GetChildAtPoint(New Point(Box.X + Box.Width \ 2, Box.Y + Box.Height \ 2))
+                                               Raise(.Btn_Close, "OnClick")
+                                           End With
+                                       End Sub
+                Watch.Start()
+                Raise(Help.Button, "OnClick")
+            End Using
+            Assert.Equal({Help.Page, Help.Page}, {Shown, VisiblePages})
+            Assert.Same(Forms.CTHelp.Btn_Close, AtCloseBox)
+            Assert.False(Forms.CTHelp.Visible)
+        Next
     End Sub
 
     <Fact>
