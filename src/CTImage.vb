@@ -20,26 +20,28 @@ Public Class CTImage
 
     Private Sub Btn_Change_Click(sender As Object, e As EventArgs) Handles Btn_Change.Click
         Dim ImageAccForm As New OpenFileDialog
-        ImageAccForm.ShowDialog()
+        If ImageAccForm.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim ImagePath As String = Microsoft.VisualBasic.Right(ImageAccForm.FileName, 3)
         ' Only the last three characters are compared with jpg, png, bmp and gif, after lowercasing,
         ' so "PHOTO.PNG" passes but a ".jpeg" file is rejected.
         Dim ImageFormat As String = Microsoft.VisualBasic.Right(LCase(ImageAccForm.FileName), 3)
         If ImageFormat = "jpg" OrElse ImageFormat = "png" OrElse ImageFormat = "bmp" OrElse ImageFormat = "gif" Then
+            Dim OldImage As Image = ValreRixSys.Guna2CirclePictureBox1.Image
+            ValreRixSys.Guna2CirclePictureBox1.Image = Image.FromStream(New IO.MemoryStream(My.Computer.FileSystem.ReadAllBytes(ImageAccForm.FileName)))
+            OldImage?.Dispose()
             My.Settings.ImagePath = ImageAccForm.FileName
-            ValreRixSys.Guna2CirclePictureBox1.Image = Image.FromFile(ImageAccForm.FileName)
             Close()
+            CTOpacityScreen.Hide()
         Else
             ValreRixSys.SetShowMsg(False, "圖片僅支援 jpg、png、bmp、gif")
         End If
-        ' The overlay is hidden whether or not the file was accepted, while this dialog stays open
-        ' after a rejected file.
-        CTOpacityScreen.Hide()
     End Sub
 
     Private Sub Btn_Preset_Click(sender As Object, e As EventArgs) Handles Btn_Preset.Click
         My.Settings.ImagePath = ""
+        Dim OldImage As Image = ValreRixSys.Guna2CirclePictureBox1.Image
         ValreRixSys.Guna2CirclePictureBox1.Image = My.Resources.AccImg
+        OldImage?.Dispose()
         Close()
         CTOpacityScreen.Hide()
     End Sub

@@ -12,7 +12,7 @@ Public Class ValreRixSys
     Private Sub ValreRixSys_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The account image chosen in CTImage lasts across starts while its file is there.
         If My.Settings.ImagePath <> "" AndAlso My.Computer.FileSystem.FileExists(My.Settings.ImagePath) Then
-            Guna2CirclePictureBox1.Image = Image.FromFile(My.Settings.ImagePath)
+            Guna2CirclePictureBox1.Image = Image.FromStream(New IO.MemoryStream(My.Computer.FileSystem.ReadAllBytes(My.Settings.ImagePath)))
         Else
             Guna2CirclePictureBox1.Image = My.Resources.AccImg
         End If
