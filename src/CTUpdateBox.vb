@@ -4,7 +4,7 @@ Public Class CTUpdateBox
     Private Sub Btn_OK_Click(sender As Object, e As EventArgs) Handles Btn_OK.Click
         ' The overlay is hidden before the update starts, and this dialog stays open.
         CTOpacityScreen.Hide()
-        ValreRixSys.UpdatetOnline()
+        ValreRixSys.UpdateOnline()
     End Sub
 #End Region
 #Region "按下取消按鈕"

@@ -51,7 +51,7 @@ Public Class UserControlRing
     ''' Returns False without playing when the file is absent. The alert switches are not consulted
     ''' here.
     ''' </summary>
-    Public Function SetCostomRing(ByVal sPath As String) As Boolean
+    Public Function SetCustomRing(ByVal sPath As String) As Boolean
         If My.Computer.FileSystem.FileExists(sPath) Then
             My.Computer.Audio.Play(sPath, AudioPlayMode.Background)
             Return True

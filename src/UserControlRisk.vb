@@ -51,7 +51,7 @@ Public Class UserControlRisk
     Private Sub Track_ErrorOrder1_ValueChanged(sender As Object, e As EventArgs) Handles Track_ErrorOrder.ValueChanged
         Try
             Label_ErrorOrder.Text = Track_ErrorOrder.Value & "筆"
-            ValreRixSys.SetErrorQrderCount(Track_ErrorOrder.Value)
+            ValreRixSys.SetErrorOrderCount(Track_ErrorOrder.Value)
         Catch ex As Exception
             CTSetup.UserControlNotice1.SetExceptionNotice("【異常下單設定】" + ex.Message)
         End Try

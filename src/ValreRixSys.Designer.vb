@@ -30,8 +30,8 @@ Partial Class ValreRixSys
         Me.TB_SymbCode = New Guna.UI2.WinForms.Guna2TextBox()
         Me.Btn_Start = New Guna.UI2.WinForms.Guna2Button()
         Me.Btn_Stop = New Guna.UI2.WinForms.Guna2Button()
-        Me.Btn_SyncOredr = New Guna.UI2.WinForms.Guna2Button()
-        Me.Btn_CloseOredr = New Guna.UI2.WinForms.Guna2Button()
+        Me.Btn_SyncOrder = New Guna.UI2.WinForms.Guna2Button()
+        Me.Btn_CloseOrder = New Guna.UI2.WinForms.Guna2Button()
         Me.Guna2HtmlLabel3 = New Guna.UI2.WinForms.Guna2HtmlLabel()
         Me.DataGridView_Strategy = New Guna.UI2.WinForms.Guna2DataGridView()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -116,23 +116,23 @@ Partial Class ValreRixSys
         Me.Btn_Stop.Size = New System.Drawing.Size(90, 30)
         Me.Btn_Stop.Text = "停止"
         '
-        'Btn_SyncOredr
+        'Btn_SyncOrder
         '
-        Me.Btn_SyncOredr.FillColor = System.Drawing.Color.FromArgb(CType(CType(78, Byte), Integer), CType(CType(53, Byte), Integer), CType(CType(138, Byte), Integer))
-        Me.Btn_SyncOredr.ForeColor = System.Drawing.Color.White
-        Me.Btn_SyncOredr.Location = New System.Drawing.Point(500, 46)
-        Me.Btn_SyncOredr.Name = "Btn_SyncOredr"
-        Me.Btn_SyncOredr.Size = New System.Drawing.Size(90, 30)
-        Me.Btn_SyncOredr.Text = "同步補單"
+        Me.Btn_SyncOrder.FillColor = System.Drawing.Color.FromArgb(CType(CType(78, Byte), Integer), CType(CType(53, Byte), Integer), CType(CType(138, Byte), Integer))
+        Me.Btn_SyncOrder.ForeColor = System.Drawing.Color.White
+        Me.Btn_SyncOrder.Location = New System.Drawing.Point(500, 46)
+        Me.Btn_SyncOrder.Name = "Btn_SyncOrder"
+        Me.Btn_SyncOrder.Size = New System.Drawing.Size(90, 30)
+        Me.Btn_SyncOrder.Text = "同步補單"
         '
-        'Btn_CloseOredr
+        'Btn_CloseOrder
         '
-        Me.Btn_CloseOredr.FillColor = System.Drawing.Color.FromArgb(CType(CType(78, Byte), Integer), CType(CType(53, Byte), Integer), CType(CType(138, Byte), Integer))
-        Me.Btn_CloseOredr.ForeColor = System.Drawing.Color.White
-        Me.Btn_CloseOredr.Location = New System.Drawing.Point(600, 46)
-        Me.Btn_CloseOredr.Name = "Btn_CloseOredr"
-        Me.Btn_CloseOredr.Size = New System.Drawing.Size(90, 30)
-        Me.Btn_CloseOredr.Text = "全部清倉"
+        Me.Btn_CloseOrder.FillColor = System.Drawing.Color.FromArgb(CType(CType(78, Byte), Integer), CType(CType(53, Byte), Integer), CType(CType(138, Byte), Integer))
+        Me.Btn_CloseOrder.ForeColor = System.Drawing.Color.White
+        Me.Btn_CloseOrder.Location = New System.Drawing.Point(600, 46)
+        Me.Btn_CloseOrder.Name = "Btn_CloseOrder"
+        Me.Btn_CloseOrder.Size = New System.Drawing.Size(90, 30)
+        Me.Btn_CloseOrder.Text = "全部清倉"
         '
         'Guna2HtmlLabel3
         '
@@ -227,8 +227,8 @@ Partial Class ValreRixSys
         Me.Controls.Add(Me.TB_SymbCode)
         Me.Controls.Add(Me.Btn_Start)
         Me.Controls.Add(Me.Btn_Stop)
-        Me.Controls.Add(Me.Btn_SyncOredr)
-        Me.Controls.Add(Me.Btn_CloseOredr)
+        Me.Controls.Add(Me.Btn_SyncOrder)
+        Me.Controls.Add(Me.Btn_CloseOrder)
         Me.Controls.Add(Me.Guna2HtmlLabel3)
         Me.Controls.Add(Me.DataGridView_Strategy)
         Me.Controls.Add(Me.DataGridView_Account)
@@ -291,7 +291,7 @@ Partial Class ValreRixSys
     Friend WithEvents Timer_SettlementDay As System.Windows.Forms.Timer
     Friend WithEvents Timer_Disconnect As System.Windows.Forms.Timer
     Friend WithEvents Timer_GetStrategyMsg As System.Windows.Forms.Timer
-    Friend WithEvents Timer_DoubleCheckContarcts As System.Windows.Forms.Timer
+    Friend WithEvents Timer_DoubleCheckContracts As System.Windows.Forms.Timer
     Friend WithEvents Timer_GetVersion As System.Windows.Forms.Timer
     Friend WithEvents Guna2HtmlToolTip1 As Guna.UI2.WinForms.Guna2HtmlToolTip
     Friend WithEvents Control1 As Guna.UI2.WinForms.Guna2DragControl
@@ -299,6 +299,6 @@ Partial Class ValreRixSys
     Friend WithEvents Control3 As Guna.UI2.WinForms.Guna2DragControl
     Friend WithEvents Control4 As Guna.UI2.WinForms.Guna2DragControl
     Friend WithEvents Control5 As Guna.UI2.WinForms.Guna2DragControl
-    Friend WithEvents Btn_CloseOredr As Guna.UI2.WinForms.Guna2Button
-    Friend WithEvents Btn_SyncOredr As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents Btn_CloseOrder As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents Btn_SyncOrder As Guna.UI2.WinForms.Guna2Button
 End Class

@@ -51,7 +51,7 @@ Public Class ValreRixSys
     End Sub
 
     ''' <summary>The button's own text, 同步補單 or 全部清倉, picks the manual order's action.</summary>
-    Private Sub Btn_SyncOredr_Click(sender As Object, e As EventArgs) Handles Btn_SyncOredr.Click, Btn_CloseOredr.Click
+    Private Sub Btn_SyncOrder_Click(sender As Object, e As EventArgs) Handles Btn_SyncOrder.Click, Btn_CloseOrder.Click
         With CTManualOrder
             .Btn_OK.Text = CType(sender, Button).Text
             .TB_SymbCode.Text = TB_SymbCode.Text
@@ -147,7 +147,7 @@ Public Class ValreRixSys
         ContinuousSecond = Second
     End Sub
 
-    Public Sub SetErrorQrderCount(Count As Integer)
+    Public Sub SetErrorOrderCount(Count As Integer)
         ErrorOrderCount = Count
     End Sub
 #End Region
@@ -157,7 +157,7 @@ Public Class ValreRixSys
     ''' Reads version.txt at the update address (My.Settings.UpdateUrl, taken relative to the program's folder), and
     ''' when it names a newer version, downloads the program file ValreRix.exe beside this one, starts it and ends.
     ''' </summary>
-    Public Sub UpdatetOnline()
+    Public Sub UpdateOnline()
         Try
             Dim Server As New Uri(New Uri(AppDomain.CurrentDomain.BaseDirectory), My.Settings.UpdateUrl)
             Using Client As New System.Net.WebClient

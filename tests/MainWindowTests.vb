@@ -100,7 +100,7 @@ Public Class MainWindowTests
         Ring.Switch_Error.Checked = True
         Raise(Ring.ImgBtn_Error, "OnClick")
         Assert.Contains("鈴聲播放程序", Logs(Main))
-        Assert.False(Ring.SetCostomRing(Path.Combine(Path.GetTempPath(), "no-such-ring.wav")))
+        Assert.False(Ring.SetCustomRing(Path.Combine(Path.GetTempPath(), "no-such-ring.wav")))
     End Sub
 
     <Fact>

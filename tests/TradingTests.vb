@@ -30,7 +30,7 @@ Public Class TradingTests
         Login("tester")
         Assert.Equal("登入成功", Main.TB_LoginStatus.Text)
         ReadStrategy(3)
-        Dim Order As CTManualOrder = OpenManualOrder(Main.Btn_SyncOredr)
+        Dim Order As CTManualOrder = OpenManualOrder(Main.Btn_SyncOrder)
         Assert.Equal({"同步補單", "TXF", "3", "0"}, {Order.Btn_OK.Text, Order.TB_SymbCode.Text, Order.TB_SQty.Text, Order.TB_AQty.Text})
         Raise(Order.Btn_OK, "OnClick")
         Assert.Equal(3, ReadStrategy(3))
@@ -42,7 +42,7 @@ Public Class TradingTests
     Public Sub CloseAllSellsTheWholePosition()
         Login("tester")
         Main.ReSendOrder(0, -2, "TXF", "市價")
-        Dim Order As CTManualOrder = OpenManualOrder(Main.Btn_CloseOredr)
+        Dim Order As CTManualOrder = OpenManualOrder(Main.Btn_CloseOrder)
         Assert.Equal({"全部清倉", "2"}, {Order.Btn_OK.Text, Order.TB_AQty.Text})
         Raise(Order.Btn_OK, "OnClick")
         Assert.Equal(0, ReadStrategy(5))
@@ -54,7 +54,7 @@ Public Class TradingTests
         Login("")
         Assert.NotEqual("登入成功", Main.TB_LoginStatus.Text)
         ReadStrategy(1)
-        Raise(OpenManualOrder(Main.Btn_SyncOredr).Btn_OK, "OnClick")
+        Raise(OpenManualOrder(Main.Btn_SyncOrder).Btn_OK, "OnClick")
         Assert.Contains(Main.TB_LoginStatus.Text & " 無法補單", Logs(Main))
         Assert.Equal(0, ReadStrategy(1))
     End Sub
@@ -62,7 +62,7 @@ Public Class TradingTests
     <Fact>
     Public Sub BadQuantityIsLoggedAndTheOrderDialogStays()
         Login("tester")
-        Dim Order As CTManualOrder = OpenManualOrder(Main.Btn_SyncOredr)
+        Dim Order As CTManualOrder = OpenManualOrder(Main.Btn_SyncOrder)
         Order.TB_SQty.Text = "three"
         Raise(Order.Btn_OK, "OnClick")
         Assert.Contains("手動下單程序，", Logs(Main))

@@ -26,7 +26,7 @@ Namespace My
             End Set
         End Property
 
-        'Where UpdatetOnline reads version.txt and the program file: a URL, or a folder relative to the program's.
+        'Where UpdateOnline reads version.txt and the program file: a URL, or a folder relative to the program's.
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("UpdateServer/")>
         Public ReadOnly Property UpdateUrl() As String
