@@ -1,5 +1,3 @@
-Imports Guna.UI2.WinForms
-
 Public Class CTImage
 
     Public Sub New()
@@ -19,17 +17,16 @@ Public Class CTImage
     End Sub
 
     Private Sub Btn_Change_Click(sender As Object, e As EventArgs) Handles Btn_Change.Click
-        Dim ImageAccForm As New OpenFileDialog
-        If ImageAccForm.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Dim ImagePath As String = Microsoft.VisualBasic.Right(ImageAccForm.FileName, 3)
+        Dim ImageDialog As New OpenFileDialog
+        If ImageDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Only the last three characters are compared with jpg, png, bmp and gif, after lowercasing,
         ' so "PHOTO.PNG" passes but a ".jpeg" file is rejected.
-        Dim ImageFormat As String = Microsoft.VisualBasic.Right(LCase(ImageAccForm.FileName), 3)
+        Dim ImageFormat As String = Microsoft.VisualBasic.Right(LCase(ImageDialog.FileName), 3)
         If ImageFormat = "jpg" OrElse ImageFormat = "png" OrElse ImageFormat = "bmp" OrElse ImageFormat = "gif" Then
             Dim OldImage As Image = ValreRixSys.Guna2CirclePictureBox1.Image
-            ValreRixSys.Guna2CirclePictureBox1.Image = Image.FromStream(New IO.MemoryStream(My.Computer.FileSystem.ReadAllBytes(ImageAccForm.FileName)))
+            ValreRixSys.Guna2CirclePictureBox1.Image = Image.FromStream(New IO.MemoryStream(My.Computer.FileSystem.ReadAllBytes(ImageDialog.FileName)))
             OldImage?.Dispose()
-            My.Settings.ImagePath = ImageAccForm.FileName
+            My.Settings.ImagePath = ImageDialog.FileName
             Close()
             CTOpacityScreen.Hide()
         Else

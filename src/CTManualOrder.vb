@@ -25,7 +25,7 @@ Public Class CTManualOrder
                         ValreRixSys.SaveLogs(ValreRixSys.TB_LoginStatus.Text & " 無法補單")
                     End If
                 Case "全部清倉"
-                    If ValreRixSys.Btn_Start.Checked Then ValreRixSys.SaveLogs("全部清倉 " & TB_SymbCode.Text & " " & TB_AQty.Text & " -> " & CStr(0))
+                    If ValreRixSys.Btn_Start.Checked Then ValreRixSys.SaveLogs("全部清倉 " & TB_SymbCode.Text & " " & TB_AQty.Text & " -> 0")
                     If ValreRixSys.TB_LoginStatus.Text = "登入成功" Then
                         ' A target of 0 closes the whole account position.
                         ValreRixSys.ReSendOrder(0, CShort(TB_AQty.Text), TB_SymbCode.Text, Cmb_OrderType.Text)

@@ -8,7 +8,7 @@ Public Class CTWarning
         End Get
     End Property
 
-    Private Sub Btn_OK_Click_1(sender As Object, e As EventArgs) Handles Btn_OK.Click
+    Private Sub Btn_OK_Click(sender As Object, e As EventArgs) Handles Btn_OK.Click
         ValreRixSys.OpenTrading()
         CTOpacityScreen.Hide()
         Me.Close()
